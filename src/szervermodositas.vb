@@ -1,0 +1,3 @@
+Public Class szervermodositas
+
+End Class

@@ -1,0 +1,3 @@
+Public Class szerveruj
+
+End Class
