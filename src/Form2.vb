@@ -58,9 +58,10 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Adds one grid row per row of szerverek; rows already in the grid are not cleared first.
+    ''' Shows one grid row per row of szerverek.
     ''' </summary>
     Sub lekerdezes()
+        DataGridView1.Rows.Clear()
         szamlalo = 1
         query = "SELECT * FROM szerverek"
 
@@ -213,5 +214,11 @@ Public Class Form2
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         MsgBox(DataGridView1.CurrentRow.Cells(0).Value.ToString() + " szerver törlésre kerül!", MsgBoxStyle.Question)
+        Dim conn As New MySqlConnection(Form1.connStr), command As New MySqlCommand("DELETE FROM szerverek WHERE szerver = @szerver", conn)
+        command.Parameters.AddWithValue("@szerver", DataGridView1.CurrentRow.Cells(0).Value.ToString())
+        conn.Open()
+        command.ExecuteNonQuery()
+        conn.Close()
+        lekerdezes()
     End Sub
 End Class

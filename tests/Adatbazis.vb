@@ -40,6 +40,21 @@ Public MustInherit Class Adatbazis
                   szerver, program, oprendszer, aktiv, lista)
     End Sub
 
+    ''' <summary>Runs katt and closes each message box that it shows; returns how many there were.</summary>
+    Protected Shared Function Uzenetekkel(katt As Action) As Integer
+        Dim db = 0
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If f.Modal Then f.Close() : db += 1
+                                       Next
+                                   End Sub
+            timer.Start()
+            katt()
+        End Using
+        Return db
+    End Function
+
     ''' <summary>The grid's cells of the row whose name is szerver, or Nothing.</summary>
     Protected Shared Function Sor(szerver As String) As String()
         For Each row As DataGridViewRow In My.MyProject.Forms.Form2.DataGridView1.Rows
