@@ -1,9 +1,10 @@
 Public Class inditokepernyo
 
-    Private Sub inditokepernyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub inditokepernyo_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Me.Visible = True
         Me.Opacity = 100
-        ' Blocks the UI thread for three seconds while the splash shows.
+        ' Paints the splash now, as the three-second wait below blocks the UI thread.
+        My.Application.DoEvents()
         Threading.Thread.Sleep(3000)
         Form1.Show()
         Me.Close()

@@ -3,8 +3,10 @@ Public Class IndulasTests
 
     <Fact>
     Public Sub Splash_OpensForm1AndCloses()
-        Dim splash = My.MyProject.Forms.inditokepernyo
+        Dim splash = My.MyProject.Forms.inditokepernyo, festve = False
+        AddHandler splash.Paint, Sub() festve = True
         splash.Show()
+        Assert.True(festve)
         Assert.True(splash.IsDisposed)
         Assert.True(My.MyProject.Forms.Form1.Visible)
     End Sub
