@@ -178,7 +178,8 @@ Public Class Form2
 
     Private Sub DataGridView1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseDoubleClick
         ' This reads back the translated text, e.g. "Távoli asztal" rather than "mstsc" and "Igen"
-        ' rather than "1". CurrentRow is Nothing when the grid has no rows.
+        ' rather than "1". Nothing happens when the grid has no rows.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         szerver = DataGridView1.CurrentRow.Cells(0).Value.ToString()
         ip = DataGridView1.CurrentRow.Cells(1).Value.ToString()
         program = DataGridView1.CurrentRow.Cells(2).Value.ToString()
@@ -198,6 +199,7 @@ Public Class Form2
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         ' Same reads as the double-click handler; keep both in step with the column order.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         szerver = DataGridView1.CurrentRow.Cells(0).Value.ToString()
         ip = DataGridView1.CurrentRow.Cells(1).Value.ToString()
         program = DataGridView1.CurrentRow.Cells(2).Value.ToString()
@@ -213,6 +215,7 @@ Public Class Form2
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         MsgBox(DataGridView1.CurrentRow.Cells(0).Value.ToString() + " szerver törlésre kerül!", MsgBoxStyle.Question)
         Dim conn As New MySqlConnection(Form1.connStr), command As New MySqlCommand("DELETE FROM szerverek WHERE szerver = @szerver", conn)
         command.Parameters.AddWithValue("@szerver", DataGridView1.CurrentRow.Cells(0).Value.ToString())
