@@ -14,7 +14,7 @@ Public Class Form2
     Public link As String = ""
     Public oprendszer As String = ""
     Public szerveres As String = ""
-    Public chrisoql As String = ""
+    Public gyorsindito As String = ""
     Public aktiv As String = ""
     Dim szamlalo As Integer = 0
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -101,14 +101,14 @@ Public Class Form2
 
             ' Like szerver above, gyorsindito, aktiv, lista, oprendszer and szerveres have no
             ' DBNull check, so they must not be NULL or GetString throws.
-            chrisoql = dataReader.GetString("gyorsindito")
+            gyorsindito = dataReader.GetString("gyorsindito")
             ' Values other than "0" and "1" pass through unchanged, and likewise each Select Case
             ' below leaves unlisted values as stored.
-            Select Case chrisoql
+            Select Case gyorsindito
                 Case "0"
-                    chrisoql = "Nem"
+                    gyorsindito = "Nem"
                 Case "1"
-                    chrisoql = "Igen"
+                    gyorsindito = "Igen"
             End Select
 
             aktiv = dataReader.GetString("aktiv")
@@ -165,9 +165,9 @@ Public Class Form2
                     szerveres = "Igen"
             End Select
 
-            ' Array order follows the columns: program goes to the remote-login column, chrisoql
+            ' Array order follows the columns: program goes to the remote-login column, gyorsindito
             ' to column 8 and lista to column 9.
-            DataGridView1.Rows.Add(New String() {szerver, ip, program, username, password, link, oprendszer, szerveres, chrisoql, lista, aktiv})
+            DataGridView1.Rows.Add(New String() {szerver, ip, program, username, password, link, oprendszer, szerveres, gyorsindito, lista, aktiv})
 
             DataGridView1.Sort(DataGridView1.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
             szamlalo += 1
@@ -188,7 +188,7 @@ Public Class Form2
         link = DataGridView1.CurrentRow.Cells(5).Value.ToString()
         oprendszer = DataGridView1.CurrentRow.Cells(6).Value.ToString()
         szerveres = DataGridView1.CurrentRow.Cells(7).Value.ToString()
-        chrisoql = DataGridView1.CurrentRow.Cells(8).Value.ToString()
+        gyorsindito = DataGridView1.CurrentRow.Cells(8).Value.ToString()
         lista = DataGridView1.CurrentRow.Cells(9).Value.ToString()
         aktiv = DataGridView1.CurrentRow.Cells(10).Value.ToString()
         szervermodositas.Show()
@@ -208,7 +208,7 @@ Public Class Form2
         link = DataGridView1.CurrentRow.Cells(5).Value.ToString()
         oprendszer = DataGridView1.CurrentRow.Cells(6).Value.ToString()
         szerveres = DataGridView1.CurrentRow.Cells(7).Value.ToString()
-        chrisoql = DataGridView1.CurrentRow.Cells(8).Value.ToString()
+        gyorsindito = DataGridView1.CurrentRow.Cells(8).Value.ToString()
         lista = DataGridView1.CurrentRow.Cells(9).Value.ToString()
         aktiv = DataGridView1.CurrentRow.Cells(10).Value.ToString()
         szervermodositas.Show()

@@ -15,7 +15,7 @@ Public Class szervermodositas
         TextBoxLink.Text = Form2.link
         ComboBoxOprendszer.Text = Form2.oprendszer
         ComboBoxSzerveres.Text = Form2.szerveres
-        ComboBoxGyorsindito.Text = Form2.chrisoql
+        ComboBoxGyorsindito.Text = Form2.gyorsindito
         ComboBoxLista.Text = Form2.lista
         ComboBoxAktiv.Text = Form2.aktiv
     End Sub
